@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ListBox1 As ListBox
+    Friend WithEvents ListBox2 As ListBox
+    Friend WithEvents ListBox3 As ListBox
+    Friend WithEvents ListView1 As ListView
+    Friend WithEvents ListView2 As ListView
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents RichTextBox1 As RichTextBox
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents ImageList1 As ImageList
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents GestionePraticheToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ArchivioPraticheToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ArchivioClientiToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ImpostazioniToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GuidaAllutilizzoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents InformazioniSuSocialManagerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents InfoPercorsoFileToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ApriPercorsoFileToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RimuoviDallelencoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents WebView21 As Microsoft.Web.WebView2.WinForms.WebView2
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents TabPage5 As TabPage
+    Friend WithEvents TabPage6 As TabPage
+    Friend WithEvents TabPage7 As TabPage
+    Friend WithEvents WebView22 As Microsoft.Web.WebView2.WinForms.WebView2
+    Friend WithEvents WebView23 As Microsoft.Web.WebView2.WinForms.WebView2
+    Friend WithEvents WebView24 As Microsoft.Web.WebView2.WinForms.WebView2
+    Friend WithEvents WebView25 As Microsoft.Web.WebView2.WinForms.WebView2
+End Class

@@ -1,0 +1,79 @@
+Imports System.ComponentModel
+Imports System.IO
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ListView2.View = View.LargeIcon
+        OpenFileDialog1.Title = "Legal Platform"
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Filter = "Word|*.doc;*.docx"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            If OpenFileDialog1.FileName.Contains(".doc") Or OpenFileDialog1.FileName.Contains(".docx") Then
+                Dim sml As New ImageList With {
+                    .ImageSize = New Point(20, 20)
+                }
+                Dim listview_items As New List(Of ListViewItem)
+                sml.Images.Add(ImageList1.Images.Item(1))
+                listview_items.Add(New ListViewItem(Path.GetFileName(OpenFileDialog1.FileName)) With {
+                    .ImageIndex = sml.Images.Count - 1
+                })
+                ListView2.SmallImageList = sml
+                ListView2.Items.AddRange(listview_items.ToArray)
+                ' The upper bound equals Count, so the array keeps one spare slot: after the first
+                ' file, Count is 1, list spans 0..1 and the path goes in 0.
+                ReDim Preserve list(ListView2.Items.Count)
+                list(ListView2.Items.Count - 1) = OpenFileDialog1.FileName
+                ' list1 and list2 use the overall item index, so slots taken by the other category
+                ' stay Nothing; with no category chosen the path goes only into list.
+                If ComboBox1.SelectedIndex = 0 Then
+                    ReDim Preserve list1(ListView2.Items.Count)
+                    list1(ListView2.Items.Count - 1) = OpenFileDialog1.FileName
+                ElseIf ComboBox1.SelectedIndex = 1 Then
+                    ReDim Preserve list2(ListView2.Items.Count)
+                    list2(ListView2.Items.Count - 1) = OpenFileDialog1.FileName
+                End If
+            End If
+        End If
+    End Sub
+    Private Sub InfoPercorsoFileToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        MsgBox(list(ListView2.FocusedItem.Index), MsgBoxStyle.Information, "Legal Platform")
+    End Sub
+
+    Private Sub ApriPercorsoFileToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim folderPath As String = Path.GetDirectoryName(list(ListView2.FocusedItem.Index))
+        ' Quoting keeps a folder path with spaces as one explorer argument.
+        Process.Start("explorer.exe", """" & folderPath & """")
+    End Sub
+
+    Private Sub RimuoviDallelencoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim risposta As MsgBoxResult = MsgBox("Sei sicuro di voler rimuovere dall'elenco " + ListView2.SelectedItems(0).Text + "?", MsgBoxStyle.YesNo, "Legal Platform")
+        If risposta = MsgBoxResult.Yes Then
+            If ListView2.SelectedItems.Count > 0 Then
+                ListView2.Items.Remove(ListView2.SelectedItems(0))
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' With no selection every entry is hidden, since the handlers read the selected or focused
+    ''' item.
+    ''' </summary>
+    Private Sub ContextMenuStrip1_Opening(sender As Object, e As CancelEventArgs) Handles ContextMenuStrip1.Opening
+        If ListView2.SelectedItems.Count > 0 Then
+            ApriPercorsoFileToolStripMenuItem.Visible = True
+            InfoPercorsoFileToolStripMenuItem.Visible = True
+            RimuoviDallelencoToolStripMenuItem.Visible = True
+        Else
+            ApriPercorsoFileToolStripMenuItem.Visible = False
+            InfoPercorsoFileToolStripMenuItem.Visible = False
+            RimuoviDallelencoToolStripMenuItem.Visible = False
+
+        End If
+    End Sub
+
+
+End Class
