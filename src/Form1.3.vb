@@ -157,7 +157,7 @@ Partial Public Class Form1
             Form2.Show()
             ' Image.FromFile keeps the file open while the image is in use, so the picture file
             ' cannot be renamed or deleted while it is displayed.
-            Form2.PictureBox1.Image = System.Drawing.Image.FromFile(directory_lista1 & "\" & ListView1.Items(ListView1.FocusedItem.Index).Text)
+            Form2.PictureBox1.Image = System.Drawing.Image.FromFile(Path.Combine(directory_lista1, ListView1.Items(ListView1.FocusedItem.Index).Text))
             Form2.PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
             ' The window title is the bare file name, without the folder.
             Form2.Text = ListView1.Items(ListView1.FocusedItem.Index).Text

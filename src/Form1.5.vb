@@ -216,8 +216,59 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Called by Form4's Salva e Chiudi: stores ListBox1's codes into the current case's list.
+    ''' </summary>
+    Public Sub memorizza_normative()
+        If ComboBox1.SelectedIndex = 0 Then
+            memorizza(ListBox1, lista_normative)
+        ElseIf ComboBox1.SelectedIndex = 1 Then
+            memorizza(ListBox1, lista_normative1)
+        End If
+    End Sub
+
     Private Sub ListBox1_DoubleClick(sender As Object, e As EventArgs) Handles ListBox1.DoubleClick
         Form5.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Called by Form5's Salva e Chiudi after ListBox2 has been refilled: stores its articles into
+    ''' the array of that code in the current case.
+    ''' </summary>
+    Public Sub ritratta(normativa As String)
+        articoli(normativa, True)
+    End Sub
+
+    ''' <summary>
+    ''' Picks the articles' array of normativa in the current case, then stores ListBox2 into it
+    ''' (salva) or shows it in ListBox2.
+    ''' </summary>
+    Private Sub articoli(normativa As String, salva As Boolean)
+        If ComboBox1.SelectedIndex = 0 Then
+            Select Case normativa
+                Case "Codice Civile" : articoli(codice_civile, salva)
+                Case "Codice Penale" : articoli(codice_penale, salva)
+                Case "Codice delle Comunicazioni Elettroniche" : articoli(codice_comunicazioni_elettroniche, salva)
+                Case "Codice dell'amministrazione digitale" : articoli(codice_amministrazione_digitale, salva)
+                Case "Direttiva Aziendale" : articoli(direttiva_aziendale, salva)
+            End Select
+        ElseIf ComboBox1.SelectedIndex = 1 Then
+            Select Case normativa
+                Case "Codice Civile" : articoli(codice_civile1, salva)
+                Case "Codice Penale" : articoli(codice_penale1, salva)
+                Case "Codice delle Comunicazioni Elettroniche" : articoli(codice_comunicazioni_elettroniche1, salva)
+                Case "Codice dell'amministrazione digitale" : articoli(codice_amministrazione_digitale1, salva)
+                Case "Direttiva Aziendale" : articoli(direttiva_aziendale1, salva)
+            End Select
+        End If
+    End Sub
+
+    Private Sub articoli(ByRef lista As String(), salva As Boolean)
+        If salva Then
+            memorizza(ListBox2, lista)
+        Else
+            mostra(lista, ListBox2)
+        End If
     End Sub
 
 End Class

@@ -44,6 +44,30 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
+    ''' Shows the stored articles of the selected code in ListBox2.
+    ''' </summary>
+    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
+        ListBox2.Items.Clear()
+        articoli(ListBox1.Text, False)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the chosen case: its codes in ListBox1 and its folders in ListBox3.
+    ''' </summary>
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+        If ComboBox1.SelectedIndex = 0 Then
+            mostra(lista_normative, ListBox1)
+            mostra(lista_directory, ListBox3)
+        ElseIf ComboBox1.SelectedIndex = 1 Then
+            mostra(lista_normative1, ListBox1)
+            mostra(lista_directory1, ListBox3)
+        End If
+        ListBox2.Items.Clear()
+        ListView1.Items.Clear()
+        RichTextBox1.Clear()
+    End Sub
+
+    ''' <summary>
     ''' The archive, settings and guide entries are placeholders that only warn that the function is
     ''' unavailable.
     ''' </summary>

@@ -34,7 +34,7 @@ Public Class Form5
         ' The displayed text of Form1's current choice picks the article set. These five headings
         ' must match what Form1.ListBox1 shows and the headings tested in
         ' CheckedListBox1_SelectedIndexChanged. Any other text falls to the last branch.
-        If Form1.ListBox1.GetItemText(Form1.ListBox1.SelectedItem) = "Codice Civile" Then
+        If Form1.ListBox1.Text = "Codice Civile" Then
             ' Label1 is both the visible heading and the key. The selection handler picks the
             ' article texts by it, and Button1_Click passes it to Form1.ritratta. Set it in every
             ' new branch added here.
@@ -47,21 +47,21 @@ Public Class Form5
             CheckedListBox1.Items.Add("Art. 3 - Capacità in materia di lavoro")
             CheckedListBox1.Items.Add("Art. 4 - Commorienza")
             CheckedListBox1.Items.Add("Art. 5 - Atti di disposizione del proprio corpo")
-        ElseIf Form1.ListBox1.GetItemText(Form1.ListBox1.SelectedItem) = "Codice Penale" Then
+        ElseIf Form1.ListBox1.Text = "Codice Penale" Then
             Label1.Text = "Codice Penale"
             CheckedListBox1.Items.Add("Art. 1 - Reati e pene: disposizione espressa di legge")
             CheckedListBox1.Items.Add("Art. 2 - Successione di leggi penali")
             CheckedListBox1.Items.Add("Art. 3 - Obbligatorietà della legge penale")
             CheckedListBox1.Items.Add("Art. 4 - Cittadino italiano. Territorio dello Stato")
             CheckedListBox1.Items.Add("Art. 5 - Ignoranza della legge penale")
-        ElseIf Form1.ListBox1.GetItemText(Form1.ListBox1.SelectedItem) = "Codice delle Comunicazioni Elettroniche" Then
+        ElseIf Form1.ListBox1.Text = "Codice delle Comunicazioni Elettroniche" Then
             Label1.Text = "Codice delle Comunicazioni Elettroniche"
             CheckedListBox1.Items.Add("Art. 1 - Definizioni")
             CheckedListBox1.Items.Add("Art. 2 - Campo di applicazione")
             CheckedListBox1.Items.Add("Art. 3 - Principi generali")
             CheckedListBox1.Items.Add("Art. 4 - Obiettivi generali della disciplina di reti e servizi di comunicazione elettronica")
             CheckedListBox1.Items.Add("Art. 5 - Regioni ed Enti locali")
-        ElseIf Form1.ListBox1.GetItemText(Form1.ListBox1.SelectedItem) = "Codice dell'amministrazione digitale" Then
+        ElseIf Form1.ListBox1.Text = "Codice dell'amministrazione digitale" Then
             Label1.Text = "Codice dell'amministrazione digitale"
             CheckedListBox1.Items.Add("Art. 1 - Definizioni")
             CheckedListBox1.Items.Add("Art. 2 - Finalità e ambito di applicazione")
@@ -74,7 +74,7 @@ Public Class Form5
             CheckedListBox1.Items.Add("Art. 4 - Partecipazione al procedimento amministrativo informatico (1)")
             CheckedListBox1.Items.Add("Art. 5 - Effettuazione di pagamenti con modalità informatiche (68)")
             CheckedListBox1.Items.Add("Art. 5bis - Comunicazioni tra imprese e amministrazioni pubbliche (1)")
-        ElseIf Form1.ListBox1.GetItemText(Form1.ListBox1.SelectedItem) = "Direttiva Aziendale" Then
+        ElseIf Form1.ListBox1.Text = "Direttiva Aziendale" Then
             Label1.Text = "Direttiva Aziendale"
             ' "Art. 1 - Definizioni" is also a caption under two other codes. ListBox2 stores bare
             ' captions with no code attached, so a saved "Art. 1 - Definizioni" ticks that article

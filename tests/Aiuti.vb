@@ -1,0 +1,99 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the tests share: a thread of the program's own for each test, the answer to the modal
+''' windows it opens, a double-click, and the report of the programs' stand-in.
+''' </summary>
+Module Aiuti
+    ''' <summary>
+    ''' Runs prova on a new thread, so that it gets new default forms (My.Forms keeps them per
+    ''' thread), then disposes every form left open.
+    ''' </summary>
+    Sub Esegui(prova As Action)
+        Dim errore As Exception = Nothing
+        Dim filo As New Threading.Thread(
+            Sub()
+                Try
+                    prova()
+                Catch ex As Exception
+                    errore = ex
+                Finally
+                    For Each finestra As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        finestra.Dispose()
+                    Next
+                End Try
+            End Sub)
+        filo.SetApartmentState(Threading.ApartmentState.STA)
+        filo.Start()
+        filo.Join()
+        If errore IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(errore).Throw()
+    End Sub
+
+    ''' <summary>Form1 as the program shows it: the default instance, loaded and on screen.</summary>
+    Function Principale() As Global.socialmanager.Form1
+        Dim finestra = Global.socialmanager.My.MyProject.Forms.Form1
+        finestra.Show()
+        Application.DoEvents()
+        Return finestra
+    End Function
+
+    ''' <summary>
+    ''' Runs azione and answers with risposta the modal window it opens (a message box or a
+    ''' dialog), after durante has run. Returns the message's text, Nothing when no message opened.
+    ''' </summary>
+    Function Rispondi(azione As Action, Optional risposta As DialogResult = DialogResult.OK, Optional durante As Action = Nothing) As String
+        Dim testo As String = Nothing
+        Dim orologio As New Timer With {.Interval = 100}
+        AddHandler orologio.Tick,
+            Sub()
+                Dim modale = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                If modale Is Nothing Then Return
+                orologio.Stop()
+                durante?.Invoke()
+                Dim campo = modale.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                If campo IsNot Nothing Then testo = campo.GetValue(modale)
+                modale.DialogResult = risposta
+            End Sub
+        orologio.Start()
+        azione()
+        orologio.Dispose()
+        Return testo
+    End Function
+
+    ''' <summary>A double-click of the mouse on controllo.</summary>
+    Sub DoppioClic(controllo As Control)
+        Dim tipo = GetType(Control)
+        tipo.GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controllo, {EventArgs.Empty})
+        tipo.GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controllo, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>Selects the item of elenco whose text is testo, as a click on it does.</summary>
+    Sub Scegli(elenco As ListView, testo As String)
+        Dim voce = elenco.Items.Cast(Of ListViewItem)().First(Function(v) v.Text = testo)
+        elenco.SelectedItems.Clear()
+        voce.Focused = True
+        voce.Selected = True
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' The report of the programs' stand-in: a new log file for it, then the lines written there,
+    ''' waited for up to ten seconds until count lines have come.
+    ''' </summary>
+    Function NuovoRegistro() As String
+        Dim registro = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("PROGRAMMI_REGISTRO", registro)
+        Return registro
+    End Function
+
+    Function Righe(registro As String, count As Integer) As String()
+        Dim limite = Date.Now.AddSeconds(10)
+        Do
+            Dim lette = File.ReadAllLines(registro)
+            If lette.Length >= count OrElse Date.Now > limite Then Return lette
+            Threading.Thread.Sleep(100)
+        Loop
+    End Function
+End Module
