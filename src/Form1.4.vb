@@ -38,20 +38,23 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub InfoPercorsoFileToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub InfoPercorsoFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InfoPercorsoFileToolStripMenuItem.Click
         MsgBox(list(ListView2.FocusedItem.Index), MsgBoxStyle.Information, "Legal Platform")
     End Sub
 
-    Private Sub ApriPercorsoFileToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ApriPercorsoFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ApriPercorsoFileToolStripMenuItem.Click
         Dim folderPath As String = Path.GetDirectoryName(list(ListView2.FocusedItem.Index))
         ' Quoting keeps a folder path with spaces as one explorer argument.
         Process.Start("explorer.exe", """" & folderPath & """")
     End Sub
 
-    Private Sub RimuoviDallelencoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub RimuoviDallelencoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RimuoviDallelencoToolStripMenuItem.Click
         Dim risposta As MsgBoxResult = MsgBox("Sei sicuro di voler rimuovere dall'elenco " + ListView2.SelectedItems(0).Text + "?", MsgBoxStyle.YesNo, "Legal Platform")
         If risposta = MsgBoxResult.Yes Then
             If ListView2.SelectedItems.Count > 0 Then
+                ' list follows ListView2's items: the paths after the removed one move up a slot.
+                Dim indice As Integer = ListView2.SelectedItems(0).Index
+                Array.Copy(list, indice + 1, list, indice, list.Length - indice - 1)
                 ListView2.Items.Remove(ListView2.SelectedItems(0))
             End If
         End If

@@ -169,7 +169,7 @@ Partial Public Class Form1
             If percorso_ms_office.Length > 1 Then
                 ' Assumes list holds full paths in the same order as ListView2's items, so the
                 ' focused index picks the matching entry.
-                directory_lista1 = Path.GetDirectoryName(list(ListView2.FocusedItem.Index))
+                Dim directory_lista1 As String = Path.GetDirectoryName(list(ListView2.FocusedItem.Index))
 
                 ' The file path is wrapped in double quotes so that a path with spaces arrives as
                 ' one argument. For example, C:\Pratiche\atto 1.docx is passed as

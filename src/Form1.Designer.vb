@@ -133,6 +133,7 @@ Partial Class Form1
         '
         'ListView2
         '
+        Me.ListView2.ContextMenuStrip = Me.ContextMenuStrip1
         Me.ListView2.Location = New System.Drawing.Point(484, 182)
         Me.ListView2.Name = "ListView2"
         Me.ListView2.Size = New System.Drawing.Size(329, 103)
@@ -369,7 +370,6 @@ Partial Class Form1
         '
         'TabControl1
         '
-        Me.TabControl1.ContextMenuStrip = Me.ContextMenuStrip1
         Me.TabControl1.Controls.Add(Me.TabPage1)
         Me.TabControl1.Controls.Add(Me.TabPage2)
         Me.TabControl1.Controls.Add(Me.TabPage3)

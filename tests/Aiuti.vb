@@ -41,9 +41,10 @@ Module Aiuti
 
     ''' <summary>
     ''' Runs azione and answers with risposta the modal window it opens (a message box or a
-    ''' dialog), after durante has run. Returns the message's text, Nothing when no message opened.
+    ''' dialog), or lets compila fill and close it. Returns the message's text, Nothing when no
+    ''' message opened.
     ''' </summary>
-    Function Rispondi(azione As Action, Optional risposta As DialogResult = DialogResult.OK, Optional durante As Action = Nothing) As String
+    Function Rispondi(azione As Action, Optional risposta As DialogResult = DialogResult.OK, Optional compila As Action(Of Form) = Nothing) As String
         Dim testo As String = Nothing
         Dim orologio As New Timer With {.Interval = 100}
         AddHandler orologio.Tick,
@@ -51,10 +52,9 @@ Module Aiuti
                 Dim modale = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
                 If modale Is Nothing Then Return
                 orologio.Stop()
-                durante?.Invoke()
                 Dim campo = modale.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 If campo IsNot Nothing Then testo = campo.GetValue(modale)
-                modale.DialogResult = risposta
+                If compila Is Nothing Then modale.DialogResult = risposta Else compila(modale)
             End Sub
         orologio.Start()
         azione()
@@ -72,7 +72,6 @@ Module Aiuti
     ''' <summary>Selects the item of elenco whose text is testo, as a click on it does.</summary>
     Sub Scegli(elenco As ListView, testo As String)
         Dim voce = elenco.Items.Cast(Of ListViewItem)().First(Function(v) v.Text = testo)
-        elenco.SelectedItems.Clear()
         voce.Focused = True
         voce.Selected = True
         Application.DoEvents()

@@ -16,17 +16,13 @@ Module Programmi
             Case Else : programma = nome
         End Select
         Dim percorso As String = String.Join(" ", argomenti).Replace("\", "/")
-        Dim riga As String
-        If File.Exists(percorso) OrElse Directory.Exists(percorso) Then
-            riga = programma & ": " & percorso
-        Else
-            riga = programma & ": percorso non trovato: " & percorso
-        End If
+        Dim trovato As Boolean = File.Exists(percorso) OrElse Directory.Exists(percorso)
+        Dim riga As String = programma & If(trovato, ": ", ": percorso non trovato: ") & percorso
         Console.WriteLine(riga)
         Dim registro As String = Environment.GetEnvironmentVariable("PROGRAMMI_REGISTRO")
         If Not String.IsNullOrEmpty(registro) Then
             File.AppendAllText(registro, riga & Environment.NewLine)
         End If
-        Return If(riga.Contains("non trovato"), 1, 0)
+        Return If(trovato, 0, 1)
     End Function
 End Module
