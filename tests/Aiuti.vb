@@ -77,22 +77,26 @@ Module Aiuti
         Application.DoEvents()
     End Sub
 
-    ''' <summary>
-    ''' The report of the programs' stand-in: a new log file for it, then the lines written there,
-    ''' waited for up to ten seconds until count lines have come.
-    ''' </summary>
+    ''' <summary>A new log file for the report of the programs' stand-in.</summary>
     Function NuovoRegistro() As String
         Dim registro = Path.GetTempFileName()
         Environment.SetEnvironmentVariable("PROGRAMMI_REGISTRO", registro)
         Return registro
     End Function
 
-    Function Righe(registro As String, count As Integer) As String()
-        Dim limite = Date.Now.AddSeconds(10)
+    ''' <summary>
+    ''' Runs azione and returns the line that the programs' stand-in adds to registro for it,
+    ''' waited for up to twenty seconds (Nothing when none came).
+    ''' </summary>
+    Function Aperto(registro As String, azione As Action) As String
+        Dim prima = File.ReadAllLines(registro).Length
+        azione()
+        Dim limite = Date.Now.AddSeconds(20)
         Do
             Dim lette = File.ReadAllLines(registro)
-            If lette.Length >= count OrElse Date.Now > limite Then Return lette
+            If lette.Length > prima Then Return lette(prima)
             Threading.Thread.Sleep(100)
-        Loop
+        Loop While Date.Now < limite
+        Return Nothing
     End Function
 End Module

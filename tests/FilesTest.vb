@@ -45,11 +45,9 @@ Public Class FilesTest
                 Dim f = Principale()
                 Dim cartella = CartellaDellaPratica(f)
                 Dim registro = NuovoRegistro()
-                For Each nome In {"atto.docx", "atto uno.docx", "sentenza.pdf"}
-                    Scegli(f.ListView1, nome)
-                Next
-                Assert.Equal({"Adobe Acrobat: " & cartella & "/sentenza.pdf", "Microsoft Word: " & cartella & "/atto uno.docx",
-                              "Microsoft Word: " & cartella & "/atto.docx"}, Righe(registro, 3).OrderBy(Function(r) r, StringComparer.Ordinal))
+                Assert.Equal("Microsoft Word: " & cartella & "/atto.docx", Aperto(registro, Sub() Scegli(f.ListView1, "atto.docx")))
+                Assert.Equal("Microsoft Word: " & cartella & "/atto uno.docx", Aperto(registro, Sub() Scegli(f.ListView1, "atto uno.docx")))
+                Assert.Equal("Adobe Acrobat: " & cartella & "/sentenza.pdf", Aperto(registro, Sub() Scegli(f.ListView1, "sentenza.pdf")))
                 For Each nome In {"foto.png", "foto.jpg", "foto.gif"}
                     Scegli(f.ListView1, nome)
                     Dim visore = Global.socialmanager.My.MyProject.Forms.Form2
@@ -92,23 +90,18 @@ Public Class FilesTest
 
     ''' <summary>
     ''' Opens the writing file scritto with a double-click, then its context menu's Info percorso
-    ''' file, whose message it returns, and Apri percorso file.
+    ''' file and Apri percorso file; checks the path shown and what the programs' stand-in opened.
     ''' </summary>
-    Private Shared Function ApriConIlMenu(f As Global.socialmanager.Form1, scritto As String) As String
+    Private Shared Sub ApriConIlMenu(f As Global.socialmanager.Form1, scritto As String)
+        Dim registro = NuovoRegistro()
         Scegli(f.ListView2, Path.GetFileName(scritto))
-        DoppioClic(f.ListView2)
+        Assert.Equal("Microsoft Word: " & scritto, Aperto(registro, Sub() DoppioClic(f.ListView2)))
         f.ListView2.ContextMenuStrip.Show(f.ListView2, New Point(5, 5))
         Assert.True(f.InfoPercorsoFileToolStripMenuItem.Visible)
-        Dim percorso = Rispondi(AddressOf f.InfoPercorsoFileToolStripMenuItem.PerformClick)
-        f.ApriPercorsoFileToolStripMenuItem.PerformClick()
+        Assert.Equal(scritto, Rispondi(AddressOf f.InfoPercorsoFileToolStripMenuItem.PerformClick))
+        Assert.Equal("Esplora risorse: " & Path.GetDirectoryName(scritto), Aperto(registro, AddressOf f.ApriPercorsoFileToolStripMenuItem.PerformClick))
         f.ListView2.ContextMenuStrip.Close()
-        Return percorso
-    End Function
-
-    ''' <summary>The stand-in's report of Word opening each file and Explorer its folder, sorted.</summary>
-    Private Shared Function Aperture(scritti As IEnumerable(Of String)) As IEnumerable(Of String)
-        Return scritti.SelectMany(Function(s) {"Microsoft Word: " & s, "Esplora risorse: " & Path.GetDirectoryName(s)}).OrderBy(Function(r) r, StringComparer.Ordinal)
-    End Function
+    End Sub
 
     <Fact>
     Public Sub I_files_di_scrittura_si_aprono_e_il_menu_segue_ciascuno()
@@ -117,9 +110,9 @@ Public Class FilesTest
                 Dim f = Principale()
                 Dim scritti = FilesDiScrittura(f)
                 Assert.Equal({"ricorso.docx", "memoria.doc"}, f.ListView2.Items.Cast(Of ListViewItem)().Select(Function(v) v.Text))
-                Dim registro = NuovoRegistro()
-                Assert.Equal(scritti, scritti.Select(Function(s) ApriConIlMenu(f, s)))
-                Assert.Equal(Aperture(scritti), Righe(registro, 4).OrderBy(Function(r) r, StringComparer.Ordinal))
+                For Each scritto In scritti
+                    ApriConIlMenu(f, scritto)
+                Next
             End Sub)
     End Sub
 
@@ -135,9 +128,7 @@ Public Class FilesTest
                              Rispondi(AddressOf f.RimuoviDallelencoToolStripMenuItem.PerformClick, DialogResult.Yes))
                 f.ListView2.ContextMenuStrip.Close()
                 Assert.Equal({"memoria.doc"}, f.ListView2.Items.Cast(Of ListViewItem)().Select(Function(v) v.Text))
-                Dim registro = NuovoRegistro()
-                Assert.Equal(scritti(1), ApriConIlMenu(f, scritti(1)))
-                Assert.Equal(Aperture({scritti(1)}), Righe(registro, 2).OrderBy(Function(r) r, StringComparer.Ordinal))
+                ApriConIlMenu(f, scritti(1))
             End Sub)
     End Sub
 End Class
