@@ -77,6 +77,11 @@ Module Aiuti
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A new empty folder.</summary>
+    Function NuovaCartella() As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+    End Function
+
     ''' <summary>A new log file for the report of the programs' stand-in.</summary>
     Function NuovoRegistro() As String
         Dim registro = Path.GetTempFileName()

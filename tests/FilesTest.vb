@@ -5,10 +5,6 @@ Imports System.Drawing.Imaging
 ''' programs' stand-in, and the writing files' context menu.
 ''' </summary>
 Public Class FilesTest
-    Private Shared Function NuovaCartella() As String
-        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
-    End Function
-
     ''' <summary>A folder of the case, holding one file of each kind, picked in ListBox3.</summary>
     Private Shared Function CartellaDellaPratica(f As Global.socialmanager.Form1) As String
         Dim cartella = NuovaCartella()

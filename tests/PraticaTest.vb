@@ -7,6 +7,13 @@ Public Class PraticaTest
         Return elenco.Items.Cast(Of Object)().Select(Function(v) elenco.GetItemText(v)).ToArray()
     End Function
 
+    ''' <summary>Articoli (Form5) opened with a double-click on codice, in ListBox1 of Form1.</summary>
+    Private Shared Function ApriArticoli(f As Global.socialmanager.Form1, codice As String) As Global.socialmanager.Form5
+        f.ListBox1.SelectedItem = codice
+        DoppioClic(f.ListBox1)
+        Return Global.socialmanager.My.MyProject.Forms.Form5
+    End Function
+
     <Fact>
     Public Sub La_seconda_pratica_mostra_le_sue_normative_articoli_e_note()
         Esegui(
@@ -64,9 +71,7 @@ Public Class PraticaTest
             Sub()
                 Dim f = Principale()
                 f.ComboBox1.SelectedIndex = 1
-                f.ListBox1.SelectedItem = "Codice Penale"
-                DoppioClic(f.ListBox1)
-                Dim articoli = Global.socialmanager.My.MyProject.Forms.Form5
+                Dim articoli = ApriArticoli(f, "Codice Penale")
                 Assert.Equal("Codice Penale", articoli.Label1.Text)
                 Assert.Equal({1, 4}, articoli.CheckedListBox1.CheckedIndices.Cast(Of Integer)())
                 articoli.CheckedListBox1.SelectedIndex = 2
@@ -85,8 +90,7 @@ Public Class PraticaTest
                 Assert.Equal(scelti, Voci(f.ListBox2))
 
                 ' Chiudi senza salvare keeps what was stored.
-                DoppioClic(f.ListBox1)
-                articoli = Global.socialmanager.My.MyProject.Forms.Form5
+                articoli = ApriArticoli(f, "Codice Penale")
                 articoli.CheckedListBox1.SetItemChecked(0, False)
                 articoli.Button2.PerformClick()
                 Assert.Equal(scelti, Voci(f.ListBox2))
@@ -99,9 +103,7 @@ Public Class PraticaTest
             Sub()
                 Dim f = Principale()
                 f.ComboBox1.SelectedIndex = 1
-                f.ListBox1.SelectedItem = "Codice dell'amministrazione digitale"
-                DoppioClic(f.ListBox1)
-                Dim articoli = Global.socialmanager.My.MyProject.Forms.Form5
+                Dim articoli = ApriArticoli(f, "Codice dell'amministrazione digitale")
                 For i = 0 To articoli.CheckedListBox1.Items.Count - 1
                     articoli.CheckedListBox1.SetItemChecked(i, True)
                 Next
@@ -129,8 +131,8 @@ Public Class PraticaTest
         Esegui(
             Sub()
                 Dim f = Principale()
-                Dim prima = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
-                Dim seconda = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+                Dim prima = NuovaCartella()
+                Dim seconda = NuovaCartella()
                 f.FolderBrowserDialog1.SelectedPath = prima
                 Rispondi(AddressOf f.Button1.PerformClick)
                 f.ComboBox1.SelectedIndex = 1
