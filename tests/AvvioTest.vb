@@ -22,6 +22,10 @@ Public Class AvvioTest
                         RemoveHandler Application.Idle, controlla
                         Dim f = Global.socialmanager.My.MyProject.Forms.Form1
                         visto.Add(f.Text & "|" & f.ComboBox1.Text & "|" & f.TextBox1.Text & "|" & f.TabControl1.TabCount)
+                        For Each c As Control In {f.Button2, f.ListView2}
+                            Dim centro = New Point(c.Left + c.Width \ 2, c.Top + c.Height \ 2)
+                            visto.Add(c.Name & " davanti: " & (f.GetChildAtPoint(centro) Is c))
+                        Next
                         For i = 0 To 7
                             f.TabControl1.SelectedIndex = i
                             Application.DoEvents()
@@ -33,7 +37,8 @@ Public Class AvvioTest
                 AddHandler Application.Idle, controlla
                 Global.socialmanager.Programma.Main()
                 Assert.Equal("Social Manager|1111-78904578A|Cliente1|8", visto(0))
-                Assert.Equal(indirizzi.Select(Function(a) a & "|True|False"), visto.Skip(1))
+                Assert.Equal({"Button2 davanti: True", "ListView2 davanti: True"}, visto.Skip(1).Take(2))
+                Assert.Equal(indirizzi.Select(Function(a) a & "|True|False"), visto.Skip(3))
             End Sub)
     End Sub
 
