@@ -1,5 +1,3 @@
-Imports System.Drawing.Imaging
-
 ''' <summary>
 ''' The files of the case (ListView1) and the writing files (ListView2), opened in Form2 or in the
 ''' programs' stand-in, and the writing files' context menu.
