@@ -15,9 +15,11 @@ Partial Public Class Form1
         Dim apri_immagine As Boolean = False
         ' The extension is whatever follows the last dot. "atto.v2.docx" splits into three parts
         ' and gives "docx". A name with no dot yields the whole name, which then matches no
-        ' branch. The comparisons below are case-sensitive, so "Atto.DOCX" is reported as an
-        ' unrecognised extension.
-        documento = Split(ListView1.Items(ListView1.FocusedItem.Index).Text, ".")
+        ' branch. The name is lower-cased first, so "Atto.DOCX" opens like "atto.docx".
+        ' Clearing the list for another folder can change the selection with no item focused:
+        ' then there is nothing to open.
+        If ListView1.FocusedItem Is Nothing Then Exit Sub
+        documento = Split(ListView1.Items(ListView1.FocusedItem.Index).Text.ToLower, ".")
         If documento(documento.Count - 1) = "doc" Or documento(documento.Count - 1) = "docx" Then
             software = "\winword.exe"
             apri_documento = True
@@ -156,7 +158,9 @@ Partial Public Class Form1
             ' on each image selection.
             Form2.Show()
             ' Image.FromFile keeps the file open while the image is in use, so the picture file
-            ' cannot be renamed or deleted while it is displayed.
+            ' cannot be renamed or deleted while it is displayed. The picture shown before is
+            ' disposed, which closes its file.
+            If Form2.PictureBox1.Image IsNot Nothing Then Form2.PictureBox1.Image.Dispose()
             Form2.PictureBox1.Image = System.Drawing.Image.FromFile(Path.Combine(directory_lista1, ListView1.Items(ListView1.FocusedItem.Index).Text))
             Form2.PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
             ' The window title is the bare file name, without the folder.
@@ -239,17 +243,20 @@ Partial Public Class Form1
         ' GetFiles returns only the files directly in the folder, with no subfolders. It throws if
         ' the folder chosen in ListBox3 no longer exists.
         For Each myFile As String In Directory.GetFiles(ListBox3.SelectedItem.ToString)
-            If myFile.Contains(".png") Or myFile.Contains(".jpeg") Or myFile.Contains(".ico") Or myFile.Contains(".jpg") Or myFile.Contains(".gif") Then
-                smallImages.Images.Add(Image.FromFile(myFile))
+            If myFile.ToLower.Contains(".png") Or myFile.ToLower.Contains(".jpeg") Or myFile.ToLower.Contains(".ico") Or myFile.ToLower.Contains(".jpg") Or myFile.ToLower.Contains(".gif") Then
+                ' The thumbnail is a copy of the picture, so the file is closed once it is read.
+                Using immagine As Image = Image.FromFile(myFile)
+                    smallImages.Images.Add(New Bitmap(immagine))
+                End Using
                 ' ImageIndex is read right after Add, so Count - 1 is the slot just filled. Each
                 ' file gets its own image slot, even when the same pdf or Word icon is repeated.
                 myListItemList.Add(New ListViewItem(Path.GetFileName(myFile)) With {.ImageIndex = smallImages.Images.Count - 1})
-            ElseIf myFile.Contains(".pdf") Then
+            ElseIf myFile.ToLower.Contains(".pdf") Then
                 ' Index 0 of ImageList1 serves as the pdf icon and index 1 as the Word icon. The
                 ' designer list must keep that order.
                 smallImages.Images.Add(ImageList1.Images(0))
                 myListItemList.Add(New ListViewItem(Path.GetFileName(myFile)) With {.ImageIndex = smallImages.Images.Count - 1})
-            ElseIf myFile.Contains(".doc") Or myFile.Contains(".docx") Then
+            ElseIf myFile.ToLower.Contains(".doc") Or myFile.ToLower.Contains(".docx") Then
                 smallImages.Images.Add(ImageList1.Images(1))
                 myListItemList.Add(New ListViewItem(Path.GetFileName(myFile)) With {.ImageIndex = smallImages.Images.Count - 1})
             End If

@@ -52,9 +52,12 @@ Partial Public Class Form1
         Dim risposta As MsgBoxResult = MsgBox("Sei sicuro di voler rimuovere dall'elenco " + ListView2.SelectedItems(0).Text + "?", MsgBoxStyle.YesNo, "Legal Platform")
         If risposta = MsgBoxResult.Yes Then
             If ListView2.SelectedItems.Count > 0 Then
-                ' list follows ListView2's items: the paths after the removed one move up a slot.
+                ' list, list1 and list2 follow ListView2's items: the paths after the removed one
+                ' move up a slot. list1 and list2 may end before it, with nothing to move.
                 Dim indice As Integer = ListView2.SelectedItems(0).Index
-                Array.Copy(list, indice + 1, list, indice, list.Length - indice - 1)
+                For Each percorsi As String() In {list, list1, list2}
+                    If indice < percorsi.Length - 1 Then Array.Copy(percorsi, indice + 1, percorsi, indice, percorsi.Length - indice - 1)
+                Next
                 ListView2.Items.Remove(ListView2.SelectedItems(0))
             End If
         End If

@@ -156,7 +156,8 @@ Partial Public Class Form1
             ' Form2 is the default instance, so repeated double-clicks reuse one viewer window.
             Form2.Show()
             ' Image.FromFile keeps the file open until the Image is disposed, so the shown picture
-            ' stays locked on disk while it is loaded.
+            ' stays locked on disk while it is loaded. The picture shown before is disposed here.
+            If Form2.PictureBox1.Image IsNot Nothing Then Form2.PictureBox1.Image.Dispose()
             Form2.PictureBox1.Image = System.Drawing.Image.FromFile(directory_lista1 + "\" + ListView2.Items(ListView2.FocusedItem.Index).Text)
             ' StretchImage scales the picture to the box size and ignores its aspect ratio.
             Form2.PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
