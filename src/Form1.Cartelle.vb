@@ -1,9 +1,3 @@
-Imports System.Drawing.Text
-Imports System.Drawing.Imaging
-Imports Microsoft.Web.WebView2.WinForms
-Imports System.Net.NetworkInformation
-Imports Microsoft.Web.WebView2.Core
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -13,7 +7,7 @@ Partial Public Class Form1
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Paths are not checked against the list, so picking the same folder twice adds it
             ' twice.
-            ListBox3.Items.Add(FolderBrowserDialog1.SelectedPath.ToString())
+            ListBox3.Items.Add(FolderBrowserDialog1.SelectedPath)
             ' Saving runs after the add, so it happens only when a folder was actually chosen.
             memorizza_directory()
         End If

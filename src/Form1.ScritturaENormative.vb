@@ -1,9 +1,4 @@
 Imports System.IO
-Imports System.Security.Cryptography
-Imports System.Web
-Imports Microsoft.Web.WebView2.Core
-Imports System.Drawing
-Imports System.Net.Mail
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

@@ -115,7 +115,7 @@ Public Class Form5
                     ' The whole caption is compared. A saved entry that equals no caption is
                     ' ignored, and one that occurs twice in ListBox2 just ticks the same article
                     ' again.
-                    If Form1.ListBox2.GetItemText(Form1.ListBox2.SelectedItem).ToString = CheckedListBox1.Items(cx).ToString Then
+                    If Form1.ListBox2.GetItemText(Form1.ListBox2.SelectedItem) = CheckedListBox1.Items(cx).ToString Then
                         ' Ticking is separate from the selection made above, so the check state
                         ' only changes here.
                         CheckedListBox1.SetItemCheckState(cx, CheckState.Checked)
