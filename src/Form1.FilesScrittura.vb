@@ -12,16 +12,14 @@ Partial Public Class Form1
         OpenFileDialog1.Filter = "Word|*.doc;*.docx"
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             If OpenFileDialog1.FileName.Contains(".doc") Or OpenFileDialog1.FileName.Contains(".docx") Then
-                Dim sml As New ImageList With {
+                Dim smallImages As New ImageList With {
                     .ImageSize = New Point(20, 20)
                 }
-                Dim listview_items As New List(Of ListViewItem)
-                sml.Images.Add(ImageList1.Images.Item(1))
-                listview_items.Add(New ListViewItem(Path.GetFileName(OpenFileDialog1.FileName)) With {
-                    .ImageIndex = sml.Images.Count - 1
+                smallImages.Images.Add(ImageList1.Images.Item(1))
+                ListView2.SmallImageList = smallImages
+                ListView2.Items.Add(New ListViewItem(Path.GetFileName(OpenFileDialog1.FileName)) With {
+                    .ImageIndex = smallImages.Images.Count - 1
                 })
-                ListView2.SmallImageList = sml
-                ListView2.Items.AddRange(listview_items.ToArray)
                 ' The upper bound equals Count, so the array keeps one spare slot: after the first
                 ' file, Count is 1, list spans 0..1 and the path goes in 0.
                 ReDim Preserve list(ListView2.Items.Count)

@@ -10,22 +10,22 @@ Partial Public Class Form1
     Private Sub ListView2_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles ListView2.MouseDoubleClick
         Dim percorso_ms_office As String = ""
         Dim eseguibile As String = ""
-        Dim array As String()
+        Dim documento As String()
         Dim trovato As Boolean = False
         Dim immagine As Boolean = False
         ' Only the text after the last dot counts as the extension. "atto.v2.docx" gives "docx". A
         ' name with no dot gives the whole name, which matches nothing and leads to the
         ' unrecognised-extension message.
-        array = Split(ListView2.Items(ListView2.FocusedItem.Index).Text, ".")
+        documento = Split(ListView2.Items(ListView2.FocusedItem.Index).Text, ".")
         ' Comparisons are case-sensitive, so "DOCX" or "Pdf" match no branch and are reported as
         ' unrecognised.
-        If array(array.Count - 1) = "doc" Or array(array.Count - 1) = "docx" Then
+        If documento(documento.Count - 1) = "doc" Or documento(documento.Count - 1) = "docx" Then
             eseguibile = "\winword.exe"
             trovato = True
-        ElseIf array(array.Count - 1) = "xls" Or array(array.Count - 1) = "xlsx" Then
+        ElseIf documento(documento.Count - 1) = "xls" Or documento(documento.Count - 1) = "xlsx" Then
             eseguibile = "\excel.exe"
             trovato = True
-        ElseIf array(array.Count - 1) = "pps" Or array(array.Count - 1) = "ppsx" Or array(array.Count - 1) = "ppt" Or array(array.Count - 1) = "pptx" Then
+        ElseIf documento(documento.Count - 1) = "pps" Or documento(documento.Count - 1) = "ppsx" Or documento(documento.Count - 1) = "ppt" Or documento(documento.Count - 1) = "pptx" Then
             eseguibile = "\powerpnt.exe"
             trovato = True
         Else
@@ -138,15 +138,15 @@ Partial Public Class Form1
                 ' is shown instead of a launch.
                 percorso_ms_office = My.Computer.FileSystem.SpecialDirectories.ProgramFiles & " (x86)\Microsoft Office\root\Office"
             End If
-        ElseIf array(array.Count - 1) = "pdf" Then
+        ElseIf documento(documento.Count - 1) = "pdf" Then
             ' Only one Acrobat folder is probed. When it is absent the path stays empty and the
             ' same error message appears as for a missing Office.
             eseguibile = "\Acrobat.exe"
             If Directory.Exists(My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "\Adobe\Acrobat DC\Acrobat") Then
                 percorso_ms_office = My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "\Adobe\Acrobat DC\Acrobat"
             End If
-        ElseIf array(array.Count - 1) = "png" Or array(array.Count - 1) = "jpg" Or array(array.Count - 1) = "jpeg" _
-            Or array(array.Count - 1) = "bmp" Or array(array.Count - 1) = "gif" Or array(array.Count - 1) = "ico" Then
+        ElseIf documento(documento.Count - 1) = "png" Or documento(documento.Count - 1) = "jpg" Or documento(documento.Count - 1) = "jpeg" _
+            Or documento(documento.Count - 1) = "bmp" Or documento(documento.Count - 1) = "gif" Or documento(documento.Count - 1) = "ico" Then
             immagine = True
             ' Form2 is the default instance, so repeated double-clicks reuse one viewer window.
             Form2.Show()
@@ -165,12 +165,12 @@ Partial Public Class Form1
             If percorso_ms_office.Length > 1 Then
                 ' Assumes list holds full paths in the same order as ListView2's items, so the
                 ' focused index picks the matching entry.
-                Dim directory_lista1 As String = Path.GetDirectoryName(list(ListView2.FocusedItem.Index))
+                Dim folderPath As String = Path.GetDirectoryName(list(ListView2.FocusedItem.Index))
 
                 ' The file path is wrapped in double quotes so that a path with spaces arrives as
                 ' one argument. For example, C:\Pratiche\atto 1.docx is passed as
                 ' "C:\Pratiche\atto 1.docx".
-                Process.Start(percorso_ms_office + eseguibile, """" + directory_lista1 + "\" + ListView2.Items(ListView2.FocusedItem.Index).Text + """")
+                Process.Start(percorso_ms_office + eseguibile, """" + folderPath + "\" + ListView2.Items(ListView2.FocusedItem.Index).Text + """")
             Else
                 MsgBox("Errore nell'apertura del File", MsgBoxStyle.Critical, title:="Legal Platform")
             End If
