@@ -243,7 +243,9 @@ Partial Public Class Form1
         ' GetFiles returns only the files directly in the folder, with no subfolders. It throws if
         ' the folder chosen in ListBox3 no longer exists.
         For Each myFile As String In Directory.GetFiles(ListBox3.SelectedItem.ToString)
-            If myFile.ToLower.Contains(".png") Or myFile.ToLower.Contains(".jpeg") Or myFile.ToLower.Contains(".ico") Or myFile.ToLower.Contains(".jpg") Or myFile.ToLower.Contains(".gif") Then
+            ' The extension checks ignore case, so FOTO.JPG is listed like foto.jpg.
+            Dim nome_file As String = myFile.ToLower
+            If nome_file.Contains(".png") Or nome_file.Contains(".jpeg") Or nome_file.Contains(".ico") Or nome_file.Contains(".jpg") Or nome_file.Contains(".gif") Then
                 ' The thumbnail is a copy of the picture, so the file is closed once it is read.
                 Using immagine As Image = Image.FromFile(myFile)
                     smallImages.Images.Add(New Bitmap(immagine))
@@ -251,12 +253,12 @@ Partial Public Class Form1
                 ' ImageIndex is read right after Add, so Count - 1 is the slot just filled. Each
                 ' file gets its own image slot, even when the same pdf or Word icon is repeated.
                 myListItemList.Add(New ListViewItem(Path.GetFileName(myFile)) With {.ImageIndex = smallImages.Images.Count - 1})
-            ElseIf myFile.ToLower.Contains(".pdf") Then
+            ElseIf nome_file.Contains(".pdf") Then
                 ' Index 0 of ImageList1 serves as the pdf icon and index 1 as the Word icon. The
                 ' designer list must keep that order.
                 smallImages.Images.Add(ImageList1.Images(0))
                 myListItemList.Add(New ListViewItem(Path.GetFileName(myFile)) With {.ImageIndex = smallImages.Images.Count - 1})
-            ElseIf myFile.ToLower.Contains(".doc") Or myFile.ToLower.Contains(".docx") Then
+            ElseIf nome_file.Contains(".doc") Or nome_file.Contains(".docx") Then
                 smallImages.Images.Add(ImageList1.Images(1))
                 myListItemList.Add(New ListViewItem(Path.GetFileName(myFile)) With {.ImageIndex = smallImages.Images.Count - 1})
             End If
